@@ -1248,24 +1248,6 @@ Partial Public Class EMR_EyeExamWithRights
     Protected WithEvents btSave As Global.System.Web.UI.WebControls.Button
 
     '''<summary>
-    '''hdnChanged control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hdnChanged As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''hidEyeCode control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidEyeCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
     '''hdnPrevEyecode control.
     '''</summary>
     '''<remarks>
@@ -1273,33 +1255,6 @@ Partial Public Class EMR_EyeExamWithRights
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Protected WithEvents hdnPrevEyecode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''ddlcovertestL control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ddlcovertestL As Global.System.Web.UI.WebControls.DropDownList
-
-    '''<summary>
-    '''ddlocularmoveL control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ddlocularmoveL As Global.System.Web.UI.WebControls.DropDownList
-
-    '''<summary>
-    '''ddlpupilreactionL control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ddlpupilreactionL As Global.System.Web.UI.WebControls.DropDownList
 
     '''<summary>
     '''hdntxtRetinoRV control.

@@ -9,51 +9,6 @@ Namespace ASP
 Partial Public Class emr_eyeexamwithrights_aspx
     Inherits Global.EMR_EyeExamWithRights
 
-    '''<summary>
-    '''txtAIolPLE control.
-    '''</summary>
-    Protected WithEvents txtAIolPLE As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtAConst control.
-    '''</summary>
-    Protected WithEvents txtAConst As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtIolPower control.
-    '''</summary>
-    Protected WithEvents txtIolPower As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''SelColorVRE control.
-    '''</summary>
-    Protected WithEvents SelColorVRE As Global.System.Web.UI.HtmlControls.HtmlSelect
-
-    '''<summary>
-    '''SelColorVLE control.
-    '''</summary>
-    Protected WithEvents SelColorVLE As Global.System.Web.UI.HtmlControls.HtmlSelect
-
-    '''<summary>
-    '''tableTonoMetry2 control.
-    '''</summary>
-    Protected WithEvents tableTonoMetry2 As Global.System.Web.UI.HtmlControls.HtmlTable
-
-    '''<summary>
-    '''UpdatePanel4 control.
-    '''</summary>
-    Protected WithEvents UpdatePanel4 As Global.System.Web.UI.UpdatePanel
-
-    '''<summary>
-    '''tab4 control.
-    '''</summary>
-    Protected WithEvents tab4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''hdntxtarmSphR control.
-    '''</summary>
-    Protected WithEvents hdntxtarmSphR As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtAIolPLE() As HtmlInputText
         Dim input As HtmlInputText = New HtmlInputText()
