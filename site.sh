@@ -72,7 +72,8 @@ case "${1:-}" in
     database
     trap stop EXIT
     start
-    mono "$HOME/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Tests.dll --noresult --work="$run"
+    packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
+    mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Tests.dll --noresult --work="$run"
     ;;
   *) echo "usage: bash site.sh start|stop|test" >&2; exit 2 ;;
 esac

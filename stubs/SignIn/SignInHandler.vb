@@ -27,6 +27,10 @@ Public Class SignInHandler
         context.Session("HoCode") = request("HoCode")
         context.Session("UserCode") = request("UserCode")
         context.Session("UserName") = request("UserName")
-        context.Response.Redirect(If(String.IsNullOrEmpty(returnUrl), "~/", returnUrl))
+        If String.IsNullOrEmpty(returnUrl) Then
+            context.Response.Write("Signed in as " & HttpUtility.HtmlEncode(request("UserCode")))
+        Else
+            context.Response.Redirect(returnUrl)
+        End If
     End Sub
 End Class
