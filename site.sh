@@ -58,7 +58,7 @@ CONF
   setsid fastcgi-mono-server4 /applications=/:"$root/src/" /socket=tcp:127.0.0.1:9000 > "$run/host.log" 2>&1 < /dev/null &
   echo $! > "$run/host.pid"
   nginx -c "$run/nginx.conf"
-  until curl -s -o /dev/null "http://127.0.0.1:8080/Login.aspx"; do sleep 1; done
+  until curl -sf -o /dev/null "http://127.0.0.1:8080/Login.aspx"; do sleep 1; done
   echo "Eye examination: http://127.0.0.1:8080/EMR/EyeExamWithRights.aspx"
   echo "Sign-in stand-in: http://127.0.0.1:8080/Login.aspx"
 }
