@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds the site and runs it on 127.0.0.1:8080: PostgreSQL, fastcgi-mono-server4 and nginx.
 #   bash site.sh start   build, load the schema, start the site (it keeps running)
-#   bash site.sh stop    stop the host and nginx
+#   bash site.sh stop    stop the host, nginx and PostgreSQL
 #   bash site.sh test    build, start, run the NUnit tests against the site, stop
 set -euo pipefail
 cd "$(dirname "$0")"
@@ -30,6 +30,11 @@ stop() {
   [ -f "$run/nginx.pid" ] && nginx -c "$run/nginx.conf" -s stop 2>/dev/null || true
   [ -f "$run/host.pid" ] && kill "$(cat "$run/host.pid")" 2>/dev/null || true
   rm -f "$run/host.pid"
+}
+
+stop_all() {
+  stop
+  service postgresql stop > /dev/null
 }
 
 start() {
@@ -65,12 +70,12 @@ CONF
 
 case "${1:-}" in
   start) build; database; start ;;
-  stop) stop ;;
+  stop) stop_all ;;
   test)
     build
     dotnet build tests/Tests.vbproj -nologo -v q
     database
-    trap stop EXIT
+    trap stop_all EXIT
     start
     packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
     mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Tests.dll --noresult --work="$run"

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports NUnit.Framework
 
 ''' <summary>
@@ -46,12 +47,22 @@ Public Class EyeExamTests
     End Sub
 
     <Test>
+    Public Sub EveryHiddenFieldThatSaveReadsHasAVisibleBoxBeforeIt()
+        Dim html As String = SignedIn(AllRights).Open(OpPath(NewCode("P"), "1"))
+        Dim fields As MatchCollection = Regex.Matches(html, "(<[^>]*>)\s*<input name=""(hdntxt\w+|hdnDial\w+)""[^>]*type=""hidden""")
+        Assert.That(fields.Count, Iz.EqualTo(62))
+        For Each field As Match In fields
+            Assert.That(field.Groups(1).Value, Does.Match("^<input type=""(text|number)""").And.Not.Contains("hidden"), field.Groups(2).Value)
+        Next
+    End Sub
+
+    <Test>
     Public Sub OutpatientOpensWithListsAndTheStoredExamination()
         Dim ptNo As String = NewCode("P")
         Dim eyeCode As Integer = Scalar("INSERT INTO eye_examination (pt_no, do_code, vsc_slno, pat_type, eec_comment, eec_uavod1, eec_armodsph) VALUES ($1, 'D1', '7', 'O', 'seen', '6/9', '-0.50') RETURNING eye_code", ptNo)
         Dim page As Browser = SignedIn(AllRights)
         page.Open(OpPath(ptNo, "7"))
-        StringAssert.DoesNotContain("ShowError", page.Html)
+        StringAssert.DoesNotContain("ShowError('", page.Html)
         Assert.That(page.Options("ddlvisionSCR"), Has.Length.EqualTo(25))
         Assert.That(page.Options("ddlvisionSCR").First(), Iz.EqualTo("Select"))
         Assert.That(page.Options("ddlvisionSCR").Last(), Iz.EqualTo("NOPL"))

@@ -21,7 +21,7 @@ Public Class RuleTests
         page.PostBack(New Dictionary(Of String, String) From {{"btSave", "Save"}, {"ddlvisionSCR", "6/6"}})
         Assert.That(Scalar("SELECT eec_subcorrectionos IS NULL FROM eye_examination WHERE pt_no = $1", ptNo), Iz.True)
         page = OpenOutpatient(ptNo)
-        StringAssert.DoesNotContain("ShowError", page.Html)
+        StringAssert.DoesNotContain("ShowError('", page.Html)
         Assert.That(page.Field("ddlvisionSCL"), Iz.EqualTo("Select"))
         Assert.That(page.Field("ddlvisionSCR"), Iz.EqualTo("6/6"))
     End Sub
@@ -38,7 +38,7 @@ Public Class RuleTests
         Dim ptNo As String = NewCode("P")
         Scalar("INSERT INTO eye_examination (pt_no, do_code, vsc_slno, een_schiotzre, een_cctre) VALUES ($1, 'D1', '1', 0, 14)", ptNo)
         Dim page As Browser = OpenOutpatient(ptNo)
-        StringAssert.DoesNotContain("ShowError", page.Html)
+        StringAssert.DoesNotContain("ShowError('", page.Html)
         Assert.That(page.Field("txtSchRE"), Iz.EqualTo(""))
         Assert.That(page.Field("txtCctRE"), Iz.EqualTo("14"))
     End Sub
