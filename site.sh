@@ -78,7 +78,10 @@ case "${1:-}" in
     trap stop_all EXIT
     start
     packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
-    mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Tests.dll --noresult --work="$run"
+    status=0
+    mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Tests.dll --noresult --work="$run" | tee "$run/nunit.log" || status=$?
+    sed -n 's/^  Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\).*/\1 passed, \2 failed/p' "$run/nunit.log"
+    exit $status
     ;;
   *) echo "usage: bash site.sh start|stop|test" >&2; exit 2 ;;
 esac

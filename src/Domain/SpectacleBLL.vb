@@ -221,7 +221,7 @@ Namespace Cylaza.Mediware.CAS.Domain
 
         ''' <summary>
         ''' Stores a new examination and gives the DTO its new eye_code. Its consultation is
-        ''' already in dto.opn_key.
+        ''' already in dto.opn_key; the consultations, entry type and source are not kept here.
         ''' </summary>
         Public Function Create(ByVal dto As SpectacleDto, ByVal opConsult As OpConsultDto, ByVal entryType As String, ByVal entryFrom As String, ByVal remarks As String, ByVal ipConsult As IPConsultDto) As Boolean
             Dim columns As New List(Of String) From {"pt_no", "do_code", "vsc_slno", "ip_no", "pat_type", "opn_key", "us_code", "nsus_code", "ho_code", "visit_date"}
@@ -237,7 +237,7 @@ Namespace Cylaza.Mediware.CAS.Domain
 
         ''' <summary>
         ''' Writes the examination fields over the row whose eye_code is dto.eye_code; True when
-        ''' that row exists.
+        ''' that row exists. The row's patient, visit and consultation stay as stored.
         ''' </summary>
         Public Function SaveEye(ByVal dto As SpectacleDto, ByVal opConsult As OpConsultDto, ByVal remarks As String, ByVal entryFrom As String) As Boolean
             Dim assignments As New List(Of String)
