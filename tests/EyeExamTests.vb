@@ -8,18 +8,8 @@ Imports NUnit.Framework
 <TestFixture>
 Public Class EyeExamTests
 
-    Private Shared Function OpPath(ByVal ptNo As String, ByVal visitNo As String) As String
-        Return Browser.PagePath & "?OPIP=OP&VisitNo=" & visitNo & "&pt_no=" & Uri.EscapeDataString(ptNo) & "&DoCode=D1&VisitDate=01/12/2026"
-    End Function
-
     Private Shared Function IpPath(ByVal ptNo As String, ByVal ipNo As String, Optional ByVal admitDate As String = "01/12/2026") As String
         Return Browser.PagePath & "?OPIP=IP&IPno=" & ipNo & "&pt_no=" & ptNo & "&DoCode=D1&Admitdate=" & admitDate & "&CvSlno=1&TrSlno=1"
-    End Function
-
-    Private Shared Function SignedIn(ByVal ParamArray rights() As String) As Browser
-        Dim user As String = NewCode("U")
-        Grant(user, "WE", rights)
-        Return New Browser().SignIn(user)
     End Function
 
     ''' <summary>

@@ -7,10 +7,8 @@ Imports NUnit.Framework
 Public Class RuleTests
 
     Private Shared Function OpenOutpatient(ByVal ptNo As String) As Browser
-        Dim user As String = NewCode("U")
-        Grant(user, "WE", AllRights)
-        Dim page As Browser = New Browser().SignIn(user)
-        page.Open(Browser.PagePath & "?OPIP=OP&VisitNo=1&pt_no=" & Uri.EscapeDataString(ptNo) & "&DoCode=D1&VisitDate=01/12/2026")
+        Dim page As Browser = SignedIn(AllRights)
+        page.Open(OpPath(ptNo, "1"))
         Return page
     End Function
 

@@ -123,6 +123,22 @@ Public Module Db
         Next
     End Sub
 
+    ''' <summary>
+    ''' A browser signed in as a new user who has the named rights of the "WE" menu set.
+    ''' </summary>
+    Public Function SignedIn(ByVal ParamArray rights() As String) As Browser
+        Dim user As String = NewCode("U")
+        Grant(user, "WE", rights)
+        Return New Browser().SignIn(user)
+    End Function
+
+    ''' <summary>
+    ''' The page's address for an outpatient visit of doctor D1 on 01/12/2026.
+    ''' </summary>
+    Public Function OpPath(ByVal ptNo As String, ByVal visitNo As String) As String
+        Return Browser.PagePath & "?OPIP=OP&VisitNo=" & visitNo & "&pt_no=" & Uri.EscapeDataString(ptNo) & "&DoCode=D1&VisitDate=01/12/2026"
+    End Function
+
     Public ReadOnly AllRights As String() = {"EYEEXAMALLFIELDS", "EYEEXAMARMIOPNCT", "EYEEXAMDIALATED", "EYEEXAMOTHERPROC", "EYEEXAMPHYEXAM"}
 
     Public ReadOnly LogFile As String = Path.Combine(Path.GetDirectoryName(GetType(Db).Assembly.Location), "..", "..", "src", "App_Data", "ErrorLog.txt")
