@@ -347,7 +347,7 @@ glbl:
                     End If
                 End If
             Else
-                Spectacle.eye_code = IIf(hidEyeCode.Value <> "", Convert.ToInt32(hidEyeCode.Value), 0)
+                Spectacle.eye_code = If(hidEyeCode.Value <> "", Convert.ToInt32(hidEyeCode.Value), 0)
                 If Request("EntryFrom") = "CD" Then
                     If objSpectacleBLL.SaveEye(Spectacle, objopconsult, "", Request("EntryFrom")) = True Then
                         fillvision()
@@ -367,7 +367,7 @@ glbl:
                 End If
 
             End If
-            Save = True
+            Throw New Exception("Spectacle Prescription not saved")
         Catch ex As Exception
             objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & _
                                     " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")

@@ -451,11 +451,11 @@ Partial Public Class EMR_EyeExamWithRights
                 ' For example, 0 leaves txtSchRE empty while 14 shows "14". Only the columns
                 ' tested against 0 follow this rule. EEN_DUCTRE, EEN_DUCTLE, the colour vision
                 ' columns and the EEC_ columns show a stored 0 as it is.
-                If Not IsDBNull(dt.Rows(0)("EEN_SCHIOTZRE")) And Not dt.Rows(0)("EEN_SCHIOTZRE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_SCHIOTZRE")) AndAlso Not dt.Rows(0)("EEN_SCHIOTZRE") = 0 Then
                     txtSchRE.Value = dt.Rows(0)("EEN_SCHIOTZRE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_SCHIOTZLE")) And Not dt.Rows(0)("EEN_SCHIOTZLE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_SCHIOTZLE")) AndAlso Not dt.Rows(0)("EEN_SCHIOTZLE") = 0 Then
                     txtSchLE.Value = dt.Rows(0)("EEN_SCHIOTZLE")
                 End If
 
@@ -467,40 +467,40 @@ Partial Public Class EMR_EyeExamWithRights
                     SelcDuctLE.Value = dt.Rows(0)("EEN_DUCTLE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_CCTRE")) And Not dt.Rows(0)("EEN_CCTRE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_CCTRE")) AndAlso Not dt.Rows(0)("EEN_CCTRE") = 0 Then
                     txtCctRE.Value = dt.Rows(0)("EEN_CCTRE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_CCTLE")) And Not dt.Rows(0)("EEN_CCTLE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_CCTLE")) AndAlso Not dt.Rows(0)("EEN_CCTLE") = 0 Then
                     txtCctLE.Value = dt.Rows(0)("EEN_CCTLE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_ACONST")) And Not dt.Rows(0)("EEN_ACONST") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_ACONST")) AndAlso Not dt.Rows(0)("EEN_ACONST") = 0 Then
                     txtAConstPointVal.Value = dt.Rows(0)("EEN_ACONST")
                 End If
 
 
-                If Not IsDBNull(dt.Rows(0)("EEN_VRE")) And Not dt.Rows(0)("EEN_VRE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_VRE")) AndAlso Not dt.Rows(0)("EEN_VRE") = 0 Then
                     txtREV.Value = dt.Rows(0)("EEN_VRE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_VLE")) And Not dt.Rows(0)("EEN_VLE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_VLE")) AndAlso Not dt.Rows(0)("EEN_VLE") = 0 Then
                     txtLEV.Value = dt.Rows(0)("EEN_VLE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_HRE")) And Not dt.Rows(0)("EEN_HRE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_HRE")) AndAlso Not dt.Rows(0)("EEN_HRE") = 0 Then
                     txtREH.Value = dt.Rows(0)("EEN_HRE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_HLE")) And Not dt.Rows(0)("EEN_HLE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_HLE")) AndAlso Not dt.Rows(0)("EEN_HLE") = 0 Then
                     txtLEH.Value = dt.Rows(0)("EEN_HLE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_AXILENGTHRE")) And Not dt.Rows(0)("EEN_AXILENGTHRE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_AXILENGTHRE")) AndAlso Not dt.Rows(0)("EEN_AXILENGTHRE") = 0 Then
                     txtALRE.Value = dt.Rows(0)("EEN_AXILENGTHRE")
                 End If
 
-                If Not IsDBNull(dt.Rows(0)("EEN_AXILENGTHLE")) And Not dt.Rows(0)("EEN_AXILENGTHLE") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_AXILENGTHLE")) AndAlso Not dt.Rows(0)("EEN_AXILENGTHLE") = 0 Then
                     txtALLE.Value = dt.Rows(0)("EEN_AXILENGTHLE")
                 End If
 
@@ -527,7 +527,7 @@ Partial Public Class EMR_EyeExamWithRights
                 End If
 
                 ' Zero means not recorded, so the IOL power box stays blank for 0.
-                If Not IsDBNull(dt.Rows(0)("EEN_IOLPOWER")) And Not dt.Rows(0)("EEN_IOLPOWER") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_IOLPOWER")) AndAlso Not dt.Rows(0)("EEN_IOLPOWER") = 0 Then
                     txtIolPower.Value = dt.Rows(0)("EEN_IOLPOWER")
                 End If
 
@@ -729,10 +729,10 @@ Partial Public Class EMR_EyeExamWithRights
 
 
                 ' Same zero rule as the other EEN_ numeric columns: 0 leaves the box empty.
-                If Not IsDBNull(dt.Rows(0)("EEN_SchimerTestOD")) And Not dt.Rows(0)("EEN_SchimerTestOD") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_SchimerTestOD")) AndAlso Not dt.Rows(0)("EEN_SchimerTestOD") = 0 Then
                     txtSchimerTestOD.Value = dt.Rows(0)("EEN_SchimerTestOD")
                 End If
-                If Not IsDBNull(dt.Rows(0)("EEN_SchimerTestOS")) And Not dt.Rows(0)("EEN_SchimerTestOS") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_SchimerTestOS")) AndAlso Not dt.Rows(0)("EEN_SchimerTestOS") = 0 Then
                     txtSchimerTestOS.Value = dt.Rows(0)("EEN_SchimerTestOS")
                 End If
 
@@ -747,7 +747,7 @@ Partial Public Class EMR_EyeExamWithRights
                     txtTonoOM.Value = dt.Rows(0)("EEC_TonoOM")
                 End If
                 ' A zero NPC value is treated as not recorded and leaves the box blank.
-                If Not IsDBNull(dt.Rows(0)("EEN_TonoNPC")) And Not dt.Rows(0)("EEN_TonoNPC") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_TonoNPC")) AndAlso Not dt.Rows(0)("EEN_TonoNPC") = 0 Then
                     txtTonoNPC.Value = dt.Rows(0)("EEN_TonoNPC")
                 End If
 
@@ -755,7 +755,7 @@ Partial Public Class EMR_EyeExamWithRights
                     txtTonoCT.Value = dt.Rows(0)("EEC_TonoCT")
                 End If
                 ' A zero NPL value is treated as not recorded and leaves the box blank.
-                If Not IsDBNull(dt.Rows(0)("EEN_TonoNPL")) And Not dt.Rows(0)("EEN_TonoNPL") = 0 Then
+                If Not IsDBNull(dt.Rows(0)("EEN_TonoNPL")) AndAlso Not dt.Rows(0)("EEN_TonoNPL") = 0 Then
                     txtTonoNPL.Value = dt.Rows(0)("EEN_TonoNPL")
                 End If
                 If Not IsDBNull(dt.Rows(0)("EEC_TonoComments")) Then

@@ -94,6 +94,8 @@ Partial Class EMR_EyeExamWithRights
                 Exit Sub
             End If
         Catch ex As Exception
+            RunScript("ShowError('Error','Failed to Load Previous Visits.');")
+            objGen.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod.Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
     End Sub
 

@@ -196,6 +196,21 @@ Public Class EyeExamTests
     End Sub
 
     <Test>
+    Public Sub SavingAgainFromCDWhenTheAdmissionsExaminationDidNotLoadReportsNothingSaved()
+        Dim user As String = NewCode("U")
+        Grant(user, "CR", AllRights)
+        Dim ptNo As String = NewCode("P")
+        NewAdmission(ptNo, "IP6")
+        Dim page As Browser = New Browser().SignIn(user)
+        page.Open(IpPath(ptNo, "IP6") & "&EntryFrom=CD")
+        page.PostBack(SaveClick(New Dictionary(Of String, String) From {{"txtNCTR", "14"}}))
+        Assert.That(page.Field("hidEyeCode"), Iz.EqualTo(""))
+        page.PostBack(SaveClick(New Dictionary(Of String, String) From {{"txtNCTR", "15"}}))
+        StringAssert.Contains("ShowError('Error','Failed to Save Spectacle Prescription.');", page.Html)
+        StringAssert.Contains("Method : Save , Exception: Spectacle Prescription not saved Exception Path : " & IpPath(ptNo, "IP6") & "&EntryFrom=CD", File.ReadAllText(LogFile))
+    End Sub
+
+    <Test>
     Public Sub LoadingAnEarlierInpatientExaminationFillsTheForm()
         Dim ptNo As String = NewCode("P")
         NewInpatientExam(ptNo, "IP3", NewAdmission(ptNo, "IP3"), "today")

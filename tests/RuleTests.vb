@@ -32,12 +32,13 @@ Public Class RuleTests
     End Sub
 
     <Test>
-    Public Sub AStoredZeroInAMeasurementShowsBlank()
+    Public Sub AStoredZeroOrNullInAMeasurementShowsBlank()
         Dim ptNo As String = NewCode("P")
-        Scalar("INSERT INTO eye_examination (pt_no, do_code, vsc_slno, een_schiotzre, een_cctre) VALUES ($1, 'D1', '1', 0, 14)", ptNo)
+        Scalar("INSERT INTO eye_examination (pt_no, do_code, vsc_slno, een_schiotzre, een_schiotzle, een_cctre) VALUES ($1, 'D1', '1', 0, NULL, 14)", ptNo)
         Dim page As Browser = OpenOutpatient(ptNo)
         StringAssert.DoesNotContain("ShowError('", page.Html)
         Assert.That(page.Field("txtSchRE"), Iz.EqualTo(""))
+        Assert.That(page.Field("txtSchLE"), Iz.EqualTo(""))
         Assert.That(page.Field("txtCctRE"), Iz.EqualTo("14"))
     End Sub
 End Class
