@@ -1,3 +1,5 @@
+Imports DatamateFx40.Mediware.CAS.Domain
+
 Partial Public Class EMR_EyeExamWithRights
     Inherits System.Web.UI.Page
 
