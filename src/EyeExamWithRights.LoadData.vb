@@ -27,7 +27,6 @@ Partial Public Class EMR_EyeExamWithRights
         Dim objIpConBLL As New Cylaza.Mediware.CAS.Domain.IPConsultBLL
         ' Read only after ConvertToDate has returned True.
         Dim validDate As DateTime
-        Dim objGen As New GenFunction
 
         Try
             '-----------Spectacle  Prescription for OP--------------------
@@ -49,7 +48,7 @@ Partial Public Class EMR_EyeExamWithRights
             Else
                 ' The admission date must be day first, in dd/MM/yyyy form. Any value
                 ' ConvertToDate rejects stops the load here, before any lookup is made.
-                If Not objGen.ConvertToDate(Request("Admitdate"), validDate, "dd/MM/yyyy") Then
+                If Not objGenFun.ConvertToDate(Request("Admitdate"), validDate, "dd/MM/yyyy") Then
                     ' This only reaches the Catch below, so the user sees the general load
                     ' message. This text appears only in the log.
                     Throw New Exception("Invalid Admit Date")

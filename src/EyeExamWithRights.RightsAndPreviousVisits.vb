@@ -19,7 +19,6 @@ Partial Class EMR_EyeExamWithRights
         Dim objMenuBZ As New MenuBLL
         Dim dtbMenuNew As New DataTable
         Dim drw As DataRow
-        Dim strRootMenu As String = "0"
         LoadSpecificRights = New List(Of Integer)
         Try
             ' Entry from "CD" reads the "CR" menu set; any other value, including none, reads
@@ -54,12 +53,11 @@ Partial Class EMR_EyeExamWithRights
     End Function
 
     Sub loadPrevdata()
-        Dim objSRegistrationBZ As New SpectacleBLL
+        Dim objSpectacleBLL As New SpectacleBLL
         Dim dtbVisitDates As DataTable = New DataTable
         Dim objSB = New System.Text.StringBuilder
-        Dim objGen As GenFunction = New GenFunction
         Try
-            dtbVisitDates = objSRegistrationBZ.GetVisitDates(Request("pt_no"), Request("DoCode"), Request("IPno"))
+            dtbVisitDates = objSpectacleBLL.GetVisitDates(Request("pt_no"), Request("DoCode"), Request("IPno"))
             If dtbVisitDates.Rows.Count > 0 Then
                 objSB.AppendLine("<table class='CommonTable' style='width:100%;'>")
                 objSB.AppendLine("<tr>")
@@ -68,15 +66,15 @@ Partial Class EMR_EyeExamWithRights
                 objSB.AppendLine("<th>Doctor</th>")
                 objSB.AppendLine("<th></th>")
                 objSB.AppendLine("</tr>")
-                Dim SINo As Integer = 0
+                Dim SlNo As Integer = 0
                 For Each dRow As DataRow In dtbVisitDates.Rows
                     ' Serial numbers count from 1 in the order the rows come back.
-                    SINo = SINo + 1
+                    SlNo = SlNo + 1
                     objSB.AppendLine("<tr>")
-                    objSB.AppendLine("<td>" & SINo & "</td>")
+                    objSB.AppendLine("<td>" & SlNo & "</td>")
                     ' Day comes first with two digits each for day and month, so a 7 in either
                     ' becomes "07".
-                    objSB.AppendLine("<td>" & objGen.GetDateString(dRow("VisitDate"), "dd/MM/yyyy") & "</td>")
+                    objSB.AppendLine("<td>" & objGenFun.GetDateString(dRow("VisitDate"), "dd/MM/yyyy") & "</td>")
 
                     ' The doctor name is HTML-encoded because it is written straight into the cell
                     ' markup.
@@ -95,7 +93,7 @@ Partial Class EMR_EyeExamWithRights
             End If
         Catch ex As Exception
             RunScript("ShowError('Error','Failed to Load Previous Visits.');")
-            objGen.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod.Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod.Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
     End Sub
 

@@ -11,7 +11,6 @@ Partial Class EMR_EyeExamWithRights
         Dim objopconsult As New Cylaza.Mediware.CAS.Core.OpConsultDto
         Dim objopconsultBLL As New Cylaza.Mediware.CAS.Domain.OpConsultBLL
         Dim Spectacle As New Cylaza.Mediware.CAS.Core.SpectacleDto
-        Dim objGenFun As New GenFunction
         Dim objIpConsult As New Cylaza.Mediware.CAS.Core.IPConsultDto
         Dim objIpConsultBLL As New Cylaza.Mediware.CAS.Domain.IPConsultBLL
         Dim dtVisitDate As DateTime
